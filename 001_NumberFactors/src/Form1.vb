@@ -1,0 +1,94 @@
+Imports System.Math
+
+Public Class Form1
+
+    ''' <summary>
+    ''' The Enter key and the menu item also call this; it never reads sender or e.
+    ''' </summary>
+    Private Sub cmdAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdd.Click
+        Try
+            Dim x As Short
+            Dim y, z As Double
+            Dim q, v As Short
+            If txtNumber.Text <> "" Then
+                y = CDbl(txtNumber.Text)
+                If y < 0 Then
+                    lstFactors.Items.Clear()
+                    q = CShort(y)
+                    ' Counts down from -1, so -6 lists -1, -2, -3, -6 in that order.
+                    For x = -1 To q Step -1
+                        If y Mod x = 0 Then lstFactors.Items.Add(x)
+                    Next
+                ElseIf y > 0 Then
+                    lstFactors.Items.Clear()
+                    ' CShort rounds to set the loop bound, but Mod uses the unrounded Double, so
+                    ' 12 lists 1, 2, 3, 4, 6, 12 and 7.5 lists nothing.
+                    v = CShort(y)
+                    For x = 1 To v
+                        If y Mod x = 0 Then lstFactors.Items.Add(x)
+                    Next
+                Else
+                    lstFactors.Items.Clear()
+                    lstFactors.Items.Add("O número zero não possui fatores")
+                End If
+            Else
+                MsgBox("Informe um número a ser calculado.", MsgBoxStyle.Critical, "Informe um valor")
+            End If
+        Catch ex As Exception
+            ' CDbl rejects non-numeric text and CShort rejects values outside the Short range;
+            ' both end here as a message box.
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        Dim rev As String = My.Application.Info.Version.ToString
+        Me.Text = "Calculadora de Fatores - Version: " & rev
+
+
+    End Sub
+
+    Private Sub txtNumber_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtNumber.KeyPress
+
+        ' Character 13 is Enter.
+        If e.KeyChar = ChrW(13) Then
+            Call cmdAdd_Click(sender, e)
+        End If
+
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEnd.Click
+        Me.Close()
+        End
+    End Sub
+
+
+    Private Sub cmdCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCalc.Click
+        ' Style 2 starts the calculator minimized with focus.
+        Shell("calc.exe", 2)
+    End Sub
+
+    Private Sub FindFactorsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FindFactorsToolStripMenuItem.Click
+        Call cmdAdd_Click(sender, e)
+    End Sub
+
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        Me.Close()
+        End
+    End Sub
+
+    Private Sub LaunchCalcToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LaunchCalcToolStripMenuItem.Click
+        Shell("calc.exe", 2)
+    End Sub
+
+    Private Sub txtNumber_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNumber.Click
+        ' limpa a caixa de texto quando clicada
+        txtNumber.Text = ""
+    End Sub
+
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
+        AboutBox1.Show()
+    End Sub
+
+End Class
