@@ -7,7 +7,7 @@ Public Class Form1
     ''' </summary>
     Private Sub cmdAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdd.Click
         Try
-            Dim x As Short
+            Dim x As Integer
             Dim y, z As Double
             Dim q, v As Short
             If txtNumber.Text <> "" Then

@@ -5,9 +5,9 @@ Public Class Form1
         Try
             Dim resto As Double
             Dim num As Double
-            ' Short limits the loops to 32767 in either direction; a larger number overflows f and
-            ' ends in the Catch.
-            Dim f As Short
+            ' CShort limits the loops to the Short range in either direction; a larger number overflows
+            ' there and ends in the Catch.
+            Dim f As Integer
 
             If txtNumero.Text.Equals("") = False Then
 
@@ -21,7 +21,7 @@ Public Class Form1
                     lstFatores.Items.Clear()
 
                     'checar fatores negativos
-                    For f = -1 To num Step -1
+                    For f = -1 To CShort(num) Step -1
                         ' A divisor leaves remainder exactly 0: for -6 the list is -1, -2, -3, -6.
                         resto = num Mod f
 
@@ -36,7 +36,7 @@ Public Class Form1
 
                     lstFatores.Items.Clear()
                     'checar fatores positivos
-                    For f = 1 To num Step +1
+                    For f = 1 To CShort(num) Step +1
                         ' With a fractional num no remainder is 0 except where f divides it
                         ' exactly, e.g. 6 gives 1, 2, 3, 6.
                         resto = num Mod f
@@ -54,7 +54,7 @@ Public Class Form1
             Else
                 MsgBox("Informe um número a ser calculado.", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Informe um valor")
             End If
-            lblmsg.Text = lstFatores.Items.Count.ToString + " fatores."
+            lblmsg.Text = If(num = 0, 0, lstFatores.Items.Count).ToString + " fatores."
 
         Catch ex As Exception
             MsgBox(ex.Message)
