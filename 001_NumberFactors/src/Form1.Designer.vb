@@ -22,7 +22,7 @@ Partial Class Form1
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.cmdAdd = New System.Windows.Forms.Button
+        Me.cmdFindFactors = New System.Windows.Forms.Button
         Me.txtNumber = New System.Windows.Forms.TextBox
         Me.lstFactors = New System.Windows.Forms.ListBox
         Me.cmdEnd = New System.Windows.Forms.Button
@@ -37,14 +37,14 @@ Partial Class Form1
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
-        'cmdAdd
+        'cmdFindFactors
         '
-        Me.cmdAdd.Location = New System.Drawing.Point(138, 62)
-        Me.cmdAdd.Name = "cmdAdd"
-        Me.cmdAdd.Size = New System.Drawing.Size(150, 23)
-        Me.cmdAdd.TabIndex = 0
-        Me.cmdAdd.Text = "Calcular Fatores"
-        Me.cmdAdd.UseVisualStyleBackColor = True
+        Me.cmdFindFactors.Location = New System.Drawing.Point(138, 62)
+        Me.cmdFindFactors.Name = "cmdFindFactors"
+        Me.cmdFindFactors.Size = New System.Drawing.Size(150, 23)
+        Me.cmdFindFactors.TabIndex = 0
+        Me.cmdFindFactors.Text = "Calcular Fatores"
+        Me.cmdFindFactors.UseVisualStyleBackColor = True
         '
         'txtNumber
         '
@@ -139,7 +139,7 @@ Partial Class Form1
         Me.Controls.Add(Me.cmdEnd)
         Me.Controls.Add(Me.lstFactors)
         Me.Controls.Add(Me.txtNumber)
-        Me.Controls.Add(Me.cmdAdd)
+        Me.Controls.Add(Me.cmdFindFactors)
         Me.Controls.Add(Me.MenuStrip1)
         Me.MainMenuStrip = Me.MenuStrip1
         Me.MaximumSize = New System.Drawing.Size(300, 320)
@@ -153,7 +153,7 @@ Partial Class Form1
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents cmdAdd As System.Windows.Forms.Button
+    Friend WithEvents cmdFindFactors As System.Windows.Forms.Button
     Friend WithEvents txtNumber As System.Windows.Forms.TextBox
     Friend WithEvents lstFactors As System.Windows.Forms.ListBox
     Friend WithEvents cmdEnd As System.Windows.Forms.Button

@@ -5,7 +5,7 @@ Public Class Form1
     ''' <summary>
     ''' The Enter key and the menu item also call this; it never reads sender or e.
     ''' </summary>
-    Private Sub cmdAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdd.Click
+    Private Sub cmdFindFactors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFindFactors.Click
         Try
             Dim x As Integer
             Dim y, z As Double
@@ -53,7 +53,7 @@ Public Class Form1
 
         ' Character 13 is Enter.
         If e.KeyChar = ChrW(13) Then
-            Call cmdAdd_Click(sender, e)
+            Call cmdFindFactors_Click(sender, e)
         End If
 
     End Sub
@@ -70,7 +70,7 @@ Public Class Form1
     End Sub
 
     Private Sub FindFactorsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FindFactorsToolStripMenuItem.Click
-        Call cmdAdd_Click(sender, e)
+        Call cmdFindFactors_Click(sender, e)
     End Sub
 
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
