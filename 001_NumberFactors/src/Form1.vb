@@ -51,8 +51,7 @@ Public Class Form1
 
     Private Sub txtNumber_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtNumber.KeyPress
 
-        ' Character 13 is Enter.
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = vbCr Then
             Call cmdFindFactors_Click(sender, e)
         End If
 
@@ -65,8 +64,7 @@ Public Class Form1
 
 
     Private Sub cmdCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCalc.Click
-        ' Style 2 starts the calculator minimized with focus.
-        Shell("calc.exe", 2)
+        Shell("calc.exe", AppWinStyle.MinimizedFocus)
     End Sub
 
     Private Sub FindFactorsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FindFactorsToolStripMenuItem.Click
@@ -79,7 +77,7 @@ Public Class Form1
     End Sub
 
     Private Sub LaunchCalcToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LaunchCalcToolStripMenuItem.Click
-        Shell("calc.exe", 2)
+        Shell("calc.exe", AppWinStyle.MinimizedFocus)
     End Sub
 
     Private Sub txtNumber_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNumber.Click

@@ -71,7 +71,7 @@ Public Class Form1
             e.Handled = True
         End If
         ' Enter was already marked handled above, so it only triggers the calculation.
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = vbCr Then
             cmdCalcular_Click(sender, e)
         End If
     End Sub
