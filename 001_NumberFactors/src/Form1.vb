@@ -8,23 +8,20 @@ Public Class Form1
     Private Sub cmdFindFactors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFindFactors.Click
         Try
             Dim x As Integer
-            Dim y, z As Double
-            Dim q, v As Short
+            Dim y As Double
             If txtNumber.Text <> "" Then
                 y = CDbl(txtNumber.Text)
                 If y < 0 Then
                     lstFactors.Items.Clear()
-                    q = CShort(y)
                     ' Counts down from -1, so -6 lists -1, -2, -3, -6 in that order.
-                    For x = -1 To q Step -1
+                    For x = -1 To CShort(y) Step -1
                         If y Mod x = 0 Then lstFactors.Items.Add(x)
                     Next
                 ElseIf y > 0 Then
                     lstFactors.Items.Clear()
                     ' CShort rounds to set the loop bound, but Mod uses the unrounded Double, so
                     ' 12 lists 1, 2, 3, 4, 6, 12 and 7.5 lists nothing.
-                    v = CShort(y)
-                    For x = 1 To v
+                    For x = 1 To CShort(y)
                         If y Mod x = 0 Then lstFactors.Items.Add(x)
                     Next
                 Else
@@ -43,8 +40,7 @@ Public Class Form1
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Dim rev As String = My.Application.Info.Version.ToString
-        Me.Text = "Calculadora de Fatores - Version: " & rev
+        Me.Text = "Calculadora de Fatores - Version: " & My.Application.Info.Version.ToString
 
 
     End Sub
